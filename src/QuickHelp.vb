@@ -1,0 +1,6 @@
+''' <summary>
+''' Shows only the guide image, docked to fill the form.
+''' </summary>
+Public Class QuickHelp
+
+End Class
