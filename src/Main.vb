@@ -35,8 +35,10 @@ Public Class Main
         ConversionGrid.DataSource = Nothing
         ConversionNodes.Clear()
         ConversionNodes.Add(New ConversionNode)
+        CType(BindingContext(ConversionNodes), CurrencyManager).Refresh()
         ConversionGrid.DataSource = ConversionNodes
         VisitorSources.Add(New TrafficSource)
+        CType(BindingContext(VisitorSources), CurrencyManager).Refresh()
         SourceGrid.DataSource = VisitorSources
         FormatConversionGrid()
         FormatSourceGrid()
@@ -53,6 +55,7 @@ Public Class Main
         ConversionGrid.Columns.Item("Input").ReadOnly = True
         ConversionGrid.Columns.Item("Input").AutoSizeMode = DataGridViewAutoSizeColumnMode.ColumnHeader
         ConversionGrid.Columns.Item("Title").HeaderText = "Name"
+        ConversionGrid.Columns.Item("Title").ReadOnly = False
         ConversionGrid.Columns.Item("Title").DisplayIndex = 4
         ConversionGrid.Columns.Item("Title").AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
         ConversionGrid.Columns.Item("Output").Visible = False
@@ -65,14 +68,17 @@ Public Class Main
         ConversionGrid.Columns.Item("OutputType").ReadOnly = True
         ConversionGrid.Columns.Item("OutputType").AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
         ConversionGrid.Columns.Item("BaseRate").HeaderText = "Conversion Rate (%)"
+        ConversionGrid.Columns.Item("BaseRate").ReadOnly = False
         ConversionGrid.Columns.Item("BaseRate").DisplayIndex = 7
         ConversionGrid.Columns.Item("BaseRate").AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
         ConversionGrid.Columns.Item("BaseRate").Width = 65
         ConversionGrid.Columns.Item("ConversionValue").HeaderText = "Conversion Value ($)"
+        ConversionGrid.Columns.Item("ConversionValue").ReadOnly = False
         ConversionGrid.Columns.Item("ConversionValue").DisplayIndex = 8
         ConversionGrid.Columns.Item("ConversionValue").AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
         ConversionGrid.Columns.Item("ConversionValue").Width = 65
         ConversionGrid.Columns.Item("Description").DisplayIndex = 10
+        ConversionGrid.Columns.Item("Description").ReadOnly = False
         ConversionGrid.Columns.Item("Description").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
         ConversionGrid.Columns.Item("Up").Width = 30
         ConversionGrid.Columns.Item("Up").HeaderText = ""
@@ -93,6 +99,7 @@ Public Class Main
     Sub FormatSourceGrid()
         For Each c As DataGridViewColumn In SourceGrid.Columns
             c.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+            c.ReadOnly = False
         Next
         SourceGrid.Columns.Item("Title").HeaderText = "Name"
         SourceGrid.Columns.Item("Title").DisplayIndex = 1
@@ -166,6 +173,7 @@ Public Class Main
         ProcessConversion()
         ConversionGrid.Refresh()
         SourceGrid.Refresh()
+        ResultsGrid.Refresh()
     End Sub
     Sub ProcessConversion()
 
@@ -423,7 +431,7 @@ Public Class Main
                 VisitorSources.Add(New TrafficSource)
 
             End If
-
+            CType(BindingContext(VisitorSources), CurrencyManager).Refresh()
             SourceGrid.DataSource = VisitorSources
             FormatSourceGrid()
             ProcessConversionUI()
@@ -476,7 +484,7 @@ Public Class Main
             For Each ToolStripMenuLoop In SourceSelection.Items
                 ToolStripMenuLoop.Checked = False
                 If ToolStripMenuLoop.Pressed Then
-                    SourceGrid.CurrentCell.Value = ToolStripMenuLoop.Tag
+                    SourceGrid.CurrentCell.Value = [Enum].Parse(GetType(TrafficType), ToolStripMenuLoop.Tag)
                     RefreshSourceView()
                     RegisterProjectChange()
                 End If
@@ -517,21 +525,19 @@ Public Class Main
                 ConversionNodes.Add(New ConversionNode)
 
             End If
-
+            CType(BindingContext(ConversionNodes), CurrencyManager).Refresh()
             ConversionGrid.DataSource = ConversionNodes
             FormatConversionGrid()
             ProcessConversionUI()
             RegisterProjectChange()
-        End If
-        If ConversionGrid.CurrentCell.OwningColumn.Name = "Up" And e.RowIndex <> -1 Then
+        ElseIf ConversionGrid.CurrentCell.OwningColumn.Name = "Up" And e.RowIndex <> -1 Then
             ConversionGrid.DataSource = Nothing
             ShiftConversionNode(e.RowIndex, -1)
             ConversionGrid.DataSource = ConversionNodes
             FormatConversionGrid()
             ProcessConversionUI()
             RegisterProjectChange()
-        End If
-        If ConversionGrid.CurrentCell.OwningColumn.Name = "Down" And e.RowIndex <> -1 Then
+        ElseIf ConversionGrid.CurrentCell.OwningColumn.Name = "Down" And e.RowIndex <> -1 Then
             ConversionGrid.DataSource = Nothing
             ShiftConversionNode(e.RowIndex, 1)
             ConversionGrid.DataSource = ConversionNodes
@@ -559,7 +565,7 @@ Public Class Main
             For Each ToolStripMenuLoop In NodeSelection.Items
                 ToolStripMenuLoop.Checked = False
                 If ToolStripMenuLoop.Pressed Then
-                    ConversionGrid.CurrentCell.Value = ToolStripMenuLoop.Tag
+                    ConversionGrid.CurrentCell.Value = [Enum].Parse(GetType(TrafficDescriptor), ToolStripMenuLoop.Tag)
                     RefreshConversionView()
                     RegisterProjectChange()
                 End If
@@ -582,13 +588,13 @@ Public Class Main
 
 
     Private Sub ConversionGrid_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles ConversionGrid.DataError
-        ConversionGrid.CurrentCell.Value = System.Text.RegularExpressions.Regex.Replace(CStr(ConversionGrid.CurrentCell.Value), "[^0-9]", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        ConversionGrid.CurrentCell.Value = CDbl(System.Text.RegularExpressions.Regex.Replace(CStr(ConversionGrid.CurrentCell.Value), "[^0-9.-]", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase))
         ConversionGrid.RefreshEdit()
         ConversionGrid.Update()
     End Sub
 
     Private Sub SourceGrid_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles SourceGrid.DataError
-        SourceGrid.CurrentCell.Value = System.Text.RegularExpressions.Regex.Replace(CStr(SourceGrid.CurrentCell.Value), "[^0-9]", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        SourceGrid.CurrentCell.Value = CDbl(System.Text.RegularExpressions.Regex.Replace(CStr(SourceGrid.CurrentCell.Value), "[^0-9.-]", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase))
         SourceGrid.RefreshEdit()
         SourceGrid.Update()
     End Sub
