@@ -469,7 +469,7 @@ Public Class Main
 
                 Me.Show()
 
-                Welcome.ShowDialog()
+                BeginInvoke(New MethodInvoker(AddressOf My.Forms.Welcome.ShowDialog))
             End If
 
 
