@@ -1,0 +1,89 @@
+Imports System.IO
+Imports ZenConversion
+
+<TestFixture>
+Public Class FileTests
+    Private Form As Main
+    Private Folder As String
+
+    <SetUp>
+    Public Sub StartMain()
+        ZenConversion.My.Settings.WelcomeAuto = False
+        ZenConversion.My.Settings.LastProject = ""
+        Folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(Folder)
+        Form = ZenConversion.My.MyProject.Forms.Main
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseMain()
+        ZenConversion.My.MyProject.Forms.Welcome = Nothing
+        ZenConversion.My.MyProject.Forms.Main = Nothing
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Test>
+    Public Sub SaveThenOpenKeepsTheProject()
+        Form.AddSource.PerformClick()
+        Form.AddConversionStep.PerformClick()
+        With Form.SourceGrid.Rows(1)
+            .Cells("Title").Value = "Newsletter"
+            .Cells("Type").Value = TrafficType.Newsletter
+            .Cells("Volume").Value = 200.0
+            .Cells("VisitorPrice").Value = 0.25
+        End With
+        With Form.ConversionGrid.Rows(1)
+            .Cells("Title").Value = "Sale"
+            .Cells("OutputType").Value = TrafficDescriptor.SaleCompletions
+            .Cells("BaseRate").Value = 5.0
+            .Cells("ConversionValue").Value = -3.0
+        End With
+        Form.SaveData(Path.Combine(Folder, "funnel"))
+        Assert.IsTrue(File.Exists(Path.Combine(Folder, "funnel.zvt")))
+        Assert.AreEqual("ZenConversion - [funnel.zvt]", Form.Text)
+
+        Form.NewDataSet()
+        Form.OpenData(Path.Combine(Folder, "funnel.zvt"))
+        Assert.AreEqual("ZenConversion - [funnel.zvt]", Form.Text)
+        Assert.AreEqual(2, Form.SourceGrid.Rows.Count)
+        Assert.AreEqual(2, Form.ConversionGrid.Rows.Count)
+        With Form.SourceGrid.Rows(1)
+            Assert.AreEqual("Newsletter", .Cells("Title").Value)
+            Assert.AreEqual(TrafficType.Newsletter, .Cells("Type").Value)
+            Assert.AreEqual(200.0, .Cells("Volume").Value)
+            Assert.AreEqual(0.25, .Cells("VisitorPrice").Value)
+        End With
+        With Form.ConversionGrid.Rows(1)
+            Assert.AreEqual("Sale", .Cells("Title").Value)
+            Assert.AreEqual(TrafficDescriptor.SaleCompletions, .Cells("OutputType").Value)
+            Assert.AreEqual(5.0, .Cells("BaseRate").Value)
+            Assert.AreEqual(-3.0, .Cells("ConversionValue").Value)
+        End With
+    End Sub
+
+    <Test>
+    Public Sub WelcomeLoadsTheDefaultProjectBesideTheProgram()
+        Assert.IsTrue(File.Exists(Path.Combine(Path.GetDirectoryName(GetType(Main).Assembly.Location), "default.zvt")))
+        Dim Welcome As Welcome = ZenConversion.My.MyProject.Forms.Welcome
+        Welcome.Show()
+        Welcome.Button1.PerformClick()
+        Assert.AreEqual("ZenConversion - [default.zvt]", Form.Text)
+        Assert.AreEqual(2, Form.SourceGrid.Rows.Count)
+        Assert.AreEqual(3, Form.ConversionGrid.Rows.Count)
+        For Column As Integer = 0 To 6
+            Assert.AreNotEqual(0.0, CDbl(Form.ResultsGrid.Rows(0).Cells(Column).Value), "column " & Column)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub WelcomeCheckboxShowsAndKeepsTheSavedChoice()
+        Dim Welcome As Welcome = ZenConversion.My.MyProject.Forms.Welcome
+        Welcome.Show()
+        Assert.IsFalse(Welcome.CheckShowOnStartup.Checked)
+        Assert.IsFalse(ZenConversion.My.Settings.WelcomeAuto)
+        Welcome.CheckShowOnStartup.Checked = True
+        Assert.IsTrue(ZenConversion.My.Settings.WelcomeAuto)
+    End Sub
+End Class
