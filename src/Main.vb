@@ -46,6 +46,8 @@ Public Class Main
         ResultsGrid.Rows.Add("0", "$0.00", "$0.00", "$0.00", "$0.00", "$0.00", "$0.00")
 
         ResultsGrid.Rows(0).Cells(0).Style.BackColor = Color.SkyBlue
+        WorkingSaveLocation = ""
+        CurrentProjectChangesMade = False
         Me.Text = "ZenConversion - [New Project]"
     End Sub
     Sub FormatConversionGrid()
@@ -347,6 +349,7 @@ Public Class Main
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         CheckChangesQuerySave()
+        My.Settings.Save()
         End
     End Sub
     Private Sub ConversionGrid_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles ConversionGrid.CellBeginEdit
@@ -464,6 +467,7 @@ Public Class Main
             ProcessConversionUI()
             If My.Application.CommandLineArgs.Count > 0 Then
                 If My.Application.CommandLineArgs(0).Contains(".zvt") Then OpenData(My.Application.CommandLineArgs(0))
+                ProcessConversionUI()
 
             ElseIf My.Settings.WelcomeAuto Then
 

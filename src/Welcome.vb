@@ -42,9 +42,10 @@ Public Class Welcome
     End Sub
 
     ''' <summary>
-    ''' Load copies the saved value in, which may fire this and write that value back.
+    ''' Load copies the saved value in, which may fire this and write that value back. The designer's
+    ''' initial Checked fires it too, before the form is shown, and must not overwrite the saved value.
     ''' </summary>
     Private Sub CheckShowOnStartup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckShowOnStartup.CheckedChanged
-        My.Settings.WelcomeAuto = Me.CheckShowOnStartup.Checked
+        If Me.Visible Then My.Settings.WelcomeAuto = Me.CheckShowOnStartup.Checked
     End Sub
 End Class
