@@ -130,7 +130,12 @@ Public Class Main
         Web.WindowStyle = ProcessWindowStyle.Hidden
         Web.FileName = "http://www.catalog.example/" & sCat & "/"
         Web.UseShellExecute = True
-        Process.Start(Web)
+        Try
+            Process.Start(Web)
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono starts no URL handler itself; hand the address to the desktop's opener.
+            Process.Start("xdg-open", Web.FileName)
+        End Try
     End Sub
     Private Sub AddConversionStep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddConversionStep.Click
         ConversionNodes.Add(New ConversionNode)

@@ -1,0 +1,28 @@
+Imports System.IO
+Imports ZenConversion
+
+<TestFixture>
+Public Class CatalogTests
+    <Test>
+    Public Sub CatalogItemOpensItsAddressInTheBrowser()
+        Dim Stubs As String = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "../../../../../stubs"))
+        Dim Log As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("PATH", Stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Log)
+        ZenConversion.My.Settings.WelcomeAuto = False
+        ZenConversion.My.Settings.LastProject = ""
+        Dim Form As Main = ZenConversion.My.MyProject.Forms.Main
+        Form.Show()
+        Try
+            Form.ToolStripMenuItem5.PerformClick()
+            For Wait As Integer = 1 To 50
+                If File.ReadAllText(Log) <> "" Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.AreEqual("http://www.catalog.example/money/" & vbLf, File.ReadAllText(Log))
+        Finally
+            ZenConversion.My.MyProject.Forms.Main = Nothing
+            File.Delete(Log)
+        End Try
+    End Sub
+End Class
