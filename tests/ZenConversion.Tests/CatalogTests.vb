@@ -9,10 +9,7 @@ Public Class CatalogTests
         Dim Log As String = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("PATH", Stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Log)
-        ZenConversion.My.Settings.WelcomeAuto = False
-        ZenConversion.My.Settings.LastProject = ""
-        Dim Form As Main = ZenConversion.My.MyProject.Forms.Main
-        Form.Show()
+        Dim Form As Main = StartMain()
         Try
             Form.ToolStripMenuItem5.PerformClick()
             For Wait As Integer = 1 To 50
@@ -21,7 +18,7 @@ Public Class CatalogTests
             Next
             Assert.AreEqual("http://www.catalog.example/money/" & vbLf, File.ReadAllText(Log))
         Finally
-            ZenConversion.My.MyProject.Forms.Main = Nothing
+            CloseForms()
             File.Delete(Log)
         End Try
     End Sub

@@ -7,20 +7,15 @@ Public Class FileTests
     Private Folder As String
 
     <SetUp>
-    Public Sub StartMain()
-        ZenConversion.My.Settings.WelcomeAuto = False
-        ZenConversion.My.Settings.LastProject = ""
+    Public Sub Start()
         Folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Folder)
-        Form = ZenConversion.My.MyProject.Forms.Main
-        Form.Show()
-        Application.DoEvents()
+        Form = StartMain()
     End Sub
 
     <TearDown>
     Public Sub CloseMain()
-        ZenConversion.My.MyProject.Forms.Welcome = Nothing
-        ZenConversion.My.MyProject.Forms.Main = Nothing
+        CloseForms()
         Directory.Delete(Folder, True)
     End Sub
 

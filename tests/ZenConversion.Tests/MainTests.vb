@@ -4,19 +4,14 @@ Imports ZenConversion
 Public Class MainTests
     Private Form As Main
 
-    ' The program's own start: My.Forms makes Main and the application shows it.
-    Private Function StartMain() As Main
-        ZenConversion.My.Settings.WelcomeAuto = False
-        ZenConversion.My.Settings.LastProject = ""
-        Form = ZenConversion.My.MyProject.Forms.Main
-        Form.Show()
-        Application.DoEvents()
-        Return Form
-    End Function
+    <SetUp>
+    Public Sub Start()
+        Form = StartMain()
+    End Sub
 
     <TearDown>
     Public Sub CloseMain()
-        ZenConversion.My.MyProject.Forms.Main = Nothing
+        CloseForms()
     End Sub
 
     Private Sub SetSource(ByVal Row As Integer, ByVal Volume As Double, ByVal VisitorPrice As Double)
@@ -36,7 +31,6 @@ Public Class MainTests
 
     <Test>
     Public Sub StartOpensNewProject()
-        StartMain()
         Assert.AreEqual("ZenConversion - [New Project]", Form.Text)
         Assert.AreEqual(1, Form.SourceGrid.Rows.Count)
         Assert.AreEqual(1, Form.ConversionGrid.Rows.Count)
@@ -45,7 +39,6 @@ Public Class MainTests
 
     <Test>
     Public Sub ResultsOfPaidSourceRevenueStepAndCostStep()
-        StartMain()
         Form.AddConversionStep.PerformClick()
         SetSource(0, 1000, 0.5)
         SetStep(0, "Visit", 10, 20)
@@ -62,7 +55,6 @@ Public Class MainTests
 
     <Test>
     Public Sub LossShowsRedUnderLossHeaders()
-        StartMain()
         SetSource(0, 1000, 5)
         SetStep(0, "Visit", 10, 20)
         Form.ProcessConversionUI()
@@ -76,7 +68,6 @@ Public Class MainTests
 
     <Test>
     Public Sub NewProjectAfterWorkingOnALaterRow()
-        StartMain()
         Form.AddSource.PerformClick()
         Form.AddConversionStep.PerformClick()
         Form.SourceGrid.CurrentCell = Form.SourceGrid.Rows(1).Cells("Title")
@@ -97,7 +88,6 @@ Public Class MainTests
 
     <Test>
     Public Sub ShiftConversionNodeStopsAtBothEnds()
-        StartMain()
         Form.AddConversionStep.PerformClick()
         Form.AddConversionStep.PerformClick()
         SetStep(0, "A", 0, 0)
@@ -122,7 +112,6 @@ Public Class MainTests
 
     <Test>
     Public Sub TypoInNumberCellKeepsTheNumber()
-        StartMain()
         SetSource(0, 1000, 0.5)
         SetStep(0, "Visit", 10, -5)
         TypeInto(Form.SourceGrid, Form.SourceGrid.Rows(0).Cells("VisitorPrice"), "abc")
