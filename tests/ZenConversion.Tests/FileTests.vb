@@ -81,4 +81,28 @@ Public Class FileTests
         Welcome.CheckShowOnStartup.Checked = True
         Assert.IsTrue(ZenConversion.My.Settings.WelcomeAuto)
     End Sub
+
+    <Test>
+    Public Sub LastProjectOpensAtTheNextStart()
+        Form.SourceGrid.Rows(0).Cells("Title").Value = "Newsletter"
+        Form.SaveData(Path.Combine(Folder, "funnel"))
+        CloseForms()
+        Form = ZenConversion.My.MyProject.Forms.Main
+        Form.Show()
+        Application.DoEvents()
+        Assert.AreEqual("ZenConversion - [funnel.zvt]", Form.Text)
+        Assert.AreEqual("Newsletter", Form.SourceGrid.Rows(0).Cells("Title").Value)
+    End Sub
+
+    <Test>
+    Public Sub WelcomeScreenMenuOpensWelcome()
+        Dim Welcome As Welcome = ZenConversion.My.MyProject.Forms.Welcome
+        Dim Shown As Boolean = False
+        Form.BeginInvoke(New MethodInvoker(Sub()
+                                               Shown = Welcome.Visible
+                                               Welcome.Close()
+                                           End Sub))
+        Form.ToolStripMenuItem1.PerformClick()
+        Assert.IsTrue(Shown)
+    End Sub
 End Class

@@ -119,4 +119,35 @@ Public Class MainTests
         Assert.AreEqual(0.5, CDbl(Form.SourceGrid.Rows(0).Cells("VisitorPrice").Value))
         Assert.AreEqual(-5, CDbl(Form.ConversionGrid.Rows(0).Cells("ConversionValue").Value))
     End Sub
+
+    Private Sub ClickCell(ByVal Grid As DataGridView, ByVal Cell As DataGridViewCell)
+        Grid.CurrentCell = Cell
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Cell.ColumnIndex, Cell.RowIndex)})
+    End Sub
+
+    <Test>
+    Public Sub DeleteCellRemovesItsRowOnly()
+        Form.AddSource.PerformClick()
+        SetSource(0, 100, 0)
+        SetSource(1, 200, 0)
+        ClickCell(Form.SourceGrid, Form.SourceGrid.Rows(1).Cells("SDelete"))
+        Assert.AreEqual(1, Form.SourceGrid.Rows.Count)
+        Assert.AreEqual(100.0, Form.SourceGrid.Rows(0).Cells("Volume").Value)
+
+        Form.AddConversionStep.PerformClick()
+        Form.AddConversionStep.PerformClick()
+        SetStep(0, "A", 0, 0)
+        SetStep(1, "B", 0, 0)
+        SetStep(2, "C", 0, 0)
+        ClickCell(Form.ConversionGrid, Form.ConversionGrid.Rows(1).Cells("Delete"))
+        Assert.AreEqual("AC", StepTitles())
+        ClickCell(Form.ConversionGrid, Form.ConversionGrid.Rows(1).Cells("Delete"))
+        Assert.AreEqual("A", StepTitles())
+    End Sub
+
+    <Test>
+    Public Sub QuickHelpMenuShowsQuickHelp()
+        Form.QuickHelpToolStripMenuItem.PerformClick()
+        Assert.IsTrue(ZenConversion.My.MyProject.Forms.QuickHelp.Visible)
+    End Sub
 End Class

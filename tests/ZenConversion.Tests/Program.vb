@@ -16,6 +16,7 @@ Module Program
 
     Sub CloseForms()
         ZenConversion.My.MyProject.Forms.Welcome = Nothing
+        ZenConversion.My.MyProject.Forms.QuickHelp = Nothing
         ZenConversion.My.MyProject.Forms.Main = Nothing
     End Sub
 End Module
