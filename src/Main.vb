@@ -301,10 +301,11 @@ Public Class Main
     End Sub
     Sub OpenData(ByVal OpenPath As String)
         Dim DataZen As New DataStore
-        Dim OpenedStream As New FileStream(OpenPath, FileMode.Open)
-        Dim binaryFormatter As New BinaryFormatter
-        DataZen = CType(binaryFormatter.Deserialize(OpenedStream), DataStore)
-        OpenedStream.Close()
+        Using OpenedStream As New FileStream(OpenPath, FileMode.Open)
+            Dim binaryFormatter As New BinaryFormatter
+            binaryFormatter.Binder = New DataStoreBinder
+            DataZen = CType(binaryFormatter.Deserialize(OpenedStream), DataStore)
+        End Using
         SourceGrid.DataSource = Nothing
         VisitorSources.Clear()
         ConversionGrid.DataSource = Nothing
@@ -328,10 +329,10 @@ Public Class Main
         DataZen.StoreVisitorSources = VisitorSources
 
         If Not SavePath.EndsWith(".zvt") Then SavePath = SavePath & ".zvt"
-        Dim FileStream As New FileStream(SavePath, FileMode.Create)
-        Dim BinaryFormatter As New BinaryFormatter
-        BinaryFormatter.Serialize(FileStream, DataZen)
-        FileStream.Close()
+        Using FileStream As New FileStream(SavePath, FileMode.Create)
+            Dim BinaryFormatter As New BinaryFormatter
+            BinaryFormatter.Serialize(FileStream, DataZen)
+        End Using
 
         WorkingSaveLocation = SavePath
         My.Settings.LastProject = SavePath

@@ -56,6 +56,15 @@ Public Class FileTests
             Assert.AreEqual(5.0, .Cells("BaseRate").Value)
             Assert.AreEqual(-3.0, .Cells("ConversionValue").Value)
         End With
+
+        Dim Foreign As New DataStore
+        Foreign.StoreVisitorSources = New ArrayList From {New Version(1, 0)}
+        Using Stream As New FileStream(Path.Combine(Folder, "foreign.zvt"), FileMode.Create)
+            Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+            Formatter.Serialize(Stream, Foreign)
+        End Using
+        Assert.Throws(Of Runtime.Serialization.SerializationException)(Sub() Form.OpenData(Path.Combine(Folder, "foreign.zvt")))
+        Assert.AreEqual("ZenConversion - [funnel.zvt]", Form.Text)
     End Sub
 
     <Test>
