@@ -469,7 +469,7 @@ Public Class Main
             FormatConversionGrid()
             NewDataSet()
             ResultsGrid.Rows(0).Cells(0).Selected = False
-            If OpenExisting = True Then OpenData(My.Settings.LastProject)
+            If OpenExisting = True AndAlso File.Exists(My.Settings.LastProject) Then OpenData(My.Settings.LastProject)
             ProcessConversionUI()
             If My.Application.CommandLineArgs.Count > 0 Then
                 If My.Application.CommandLineArgs(0).Contains(".zvt") Then OpenData(My.Application.CommandLineArgs(0))

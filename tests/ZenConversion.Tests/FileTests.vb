@@ -101,6 +101,19 @@ Public Class FileTests
         Application.DoEvents()
         Assert.AreEqual("ZenConversion - [funnel.zvt]", Form.Text)
         Assert.AreEqual("Newsletter", Form.SourceGrid.Rows(0).Cells("Title").Value)
+
+        File.Delete(Path.Combine(Folder, "funnel.zvt"))
+        CloseForms()
+        ' The program's start ends on an exception that reaches the message loop; record it here.
+        Dim Thrown As Exception = Nothing
+        Dim Record As New Threading.ThreadExceptionEventHandler(Sub(Sender, Args) Thrown = Args.Exception)
+        AddHandler Application.ThreadException, Record
+        Form = ZenConversion.My.MyProject.Forms.Main
+        Form.Show()
+        Application.DoEvents()
+        RemoveHandler Application.ThreadException, Record
+        Assert.IsNull(Thrown)
+        Assert.AreEqual("ZenConversion - [New Project]", Form.Text)
     End Sub
 
     <Test>
