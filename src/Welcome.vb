@@ -6,6 +6,7 @@ Public Class Welcome
         ' the executable.
         Dim F As New FileInfo(AppDomain.CurrentDomain.BaseDirectory.ToString & "default.zvt")
         If F.Exists = True Then
+            Main.CheckChangesQuerySave()
             Main.OpenData(AppDomain.CurrentDomain.BaseDirectory.ToString & "default.zvt")
             Main.ProcessConversionUI()
             Me.Close()

@@ -70,8 +70,12 @@ Public Class FileTests
     <Test>
     Public Sub WelcomeLoadsTheDefaultProjectBesideTheProgram()
         Assert.IsTrue(File.Exists(Path.Combine(Path.GetDirectoryName(GetType(Main).Assembly.Location), "default.zvt")))
+        Form.SaveData(Path.Combine(Folder, "funnel"))
+        Form.SourceGrid.Rows(0).Cells("Title").Value = "Newsletter"
+        Form.RegisterProjectChange()
         Dim Welcome As Welcome = ZenConversion.My.MyProject.Forms.Welcome
         Welcome.Show()
+        Form.BeginInvoke(New MethodInvoker(AddressOf AnswerYes))
         Welcome.Button1.PerformClick()
         Assert.AreEqual("ZenConversion - [default.zvt]", Form.Text)
         Assert.AreEqual(2, Form.SourceGrid.Rows.Count)
@@ -79,6 +83,8 @@ Public Class FileTests
         For Column As Integer = 0 To 6
             Assert.AreNotEqual(0.0, CDbl(Form.ResultsGrid.Rows(0).Cells(Column).Value), "column " & Column)
         Next
+        Form.OpenData(Path.Combine(Folder, "funnel.zvt"))
+        Assert.AreEqual("Newsletter", Form.SourceGrid.Rows(0).Cells("Title").Value)
     End Sub
 
     <Test>

@@ -14,6 +14,13 @@ Module Program
         Return Form
     End Function
 
+    ''' <summary>Answers Yes to the message box that is open, as a user would.</summary>
+    Sub AnswerYes()
+        For Each Open As Form In Application.OpenForms
+            If Open.GetType().Name = "MessageBoxForm" Then Open.DialogResult = DialogResult.Yes
+        Next
+    End Sub
+
     Sub CloseForms()
         ZenConversion.My.MyProject.Forms.Welcome = Nothing
         ZenConversion.My.MyProject.Forms.QuickHelp = Nothing
