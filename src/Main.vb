@@ -228,16 +228,16 @@ Public Class Main
         VisitorCost = Math.Round(NetGain / VisitorTotal, 2)
         If ResultsGrid.Rows.Count = 0 Then Exit Sub
         With ResultsGrid.Rows(0)
-            .Cells(0).Value = Math.Round(CDbl(ConversionValueSpend)).ToString
-            .Cells(1).Value = CDbl(GrossValueSpend).ToString
+            .Cells(0).Value = Math.Round(ConversionValueSpend).ToString
+            .Cells(1).Value = GrossValueSpend.ToString
             .Cells(1).ValueType = GetType(Decimal)
             .Cells(1).Style.Format = "C2"
             .Cells(1).Value = CSng(.Cells(1).Value)
-            .Cells(2).Value = CDbl(TotalVisitorCost).ToString
+            .Cells(2).Value = TotalVisitorCost.ToString
             .Cells(2).ValueType = GetType(Decimal)
             .Cells(2).Style.Format = "C2"
             .Cells(2).Value = CSng(.Cells(2).Value)
-            .Cells(3).Value = CDbl(ConversionValueRevenue).ToString
+            .Cells(3).Value = ConversionValueRevenue.ToString
             .Cells(3).ValueType = GetType(Decimal)
             .Cells(3).Style.Format = "C2"
             .Cells(3).Value = CSng(.Cells(3).Value)
@@ -249,11 +249,11 @@ Public Class Main
                 .Cells(4).Style.ForeColor = Color.Red
                 ResultsGrid.Columns("TotalProfit").HeaderText = "Total Loss"
             End If
-            .Cells(4).Value = CDbl(NetGain).ToString
+            .Cells(4).Value = NetGain.ToString
             .Cells(4).ValueType = GetType(Decimal)
             .Cells(4).Style.Format = "C2"
             .Cells(4).Value = CSng(.Cells(4).Value)
-            .Cells(5).Value = CDbl(NetFinalConversionCost).ToString
+            .Cells(5).Value = NetFinalConversionCost.ToString
             .Cells(5).ValueType = GetType(Decimal)
             .Cells(5).Style.Format = "C2"
             .Cells(5).Value = CSng(.Cells(5).Value)
@@ -265,7 +265,7 @@ Public Class Main
                 .Cells(6).Style.ForeColor = Color.Red
                 ResultsGrid.Columns("VisitorProfit").HeaderText = "Loss Per Initial Visitor"
             End If
-            .Cells(6).Value = CDbl(VisitorCost).ToString
+            .Cells(6).Value = VisitorCost.ToString
             .Cells(6).ValueType = GetType(Decimal)
             .Cells(6).Style.Format = "C2"
             .Cells(6).Value = CSng(.Cells(6).Value)
@@ -300,7 +300,7 @@ Public Class Main
 
     End Sub
     Sub OpenData(ByVal OpenPath As String)
-        Dim DataZen As New DataStore
+        Dim DataZen As DataStore
         Using OpenedStream As New FileStream(OpenPath, FileMode.Open)
             Dim binaryFormatter As New BinaryFormatter
             binaryFormatter.Binder = New DataStoreBinder
@@ -560,8 +560,8 @@ Public Class Main
     Sub ShiftConversionNode(ByVal ItemIndex As Long, ByVal Direction As Integer)
         If (ItemIndex + Direction) > (ConversionNodes.Count - 1) Then Exit Sub
         If (ItemIndex + Direction) < 0 Then Exit Sub
-        Dim NodeA As New ConversionNode
-        Dim NodeB As New ConversionNode
+        Dim NodeA As ConversionNode
+        Dim NodeB As ConversionNode
         NodeB = ConversionNodes.Item(ItemIndex)
         NodeA = ConversionNodes.Item(ItemIndex + Direction)
         ConversionNodes.Item(ItemIndex + Direction) = NodeB

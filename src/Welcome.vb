@@ -4,10 +4,10 @@ Public Class Welcome
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' BaseDirectory is the running program's folder, so the default project must sit beside
         ' the executable.
-        Dim F As New FileInfo(AppDomain.CurrentDomain.BaseDirectory.ToString & "default.zvt")
+        Dim F As New FileInfo(AppDomain.CurrentDomain.BaseDirectory & "default.zvt")
         If F.Exists = True Then
             Main.CheckChangesQuerySave()
-            Main.OpenData(AppDomain.CurrentDomain.BaseDirectory.ToString & "default.zvt")
+            Main.OpenData(AppDomain.CurrentDomain.BaseDirectory & "default.zvt")
             Main.ProcessConversionUI()
             Me.Close()
         Else
