@@ -185,50 +185,50 @@ Public Class Main
     Sub ProcessConversion()
 
         Dim ConversionValueConvSpend As Double
-        Dim ConversionValueSpend As Double
+        Dim ProfitableEvents As Double
         Dim ConversionValueRevenue As Double
         Dim GrossValueSpend As Double
         Dim NetGain As Double
         Dim NetFinalConversionCost As Double
-        Dim VisitorCost As Double
+        Dim ProfitPerVisitor As Double
 
         Dim BoolFillin As Boolean
         Dim TotalVisitorCost As Double
         Dim ConversionOutputTemp As Double
         Dim VisitorTotal As Long
-        Dim LastSource As TrafficSource
-        Dim LastConstant As ConversionNode
+        Dim Source As TrafficSource
+        Dim Node As ConversionNode
 
-        For Each LastSource In VisitorSources
-            VisitorTotal += LastSource.Volume
-            TotalVisitorCost += LastSource.VisitorPrice * LastSource.Volume
-            GrossValueSpend += LastSource.VisitorPrice * LastSource.Volume
+        For Each Source In VisitorSources
+            VisitorTotal += Source.Volume
+            TotalVisitorCost += Source.VisitorPrice * Source.Volume
+            GrossValueSpend += Source.VisitorPrice * Source.Volume
         Next
-        For Each LastConstant In ConversionNodes
+        For Each Node In ConversionNodes
             If Not BoolFillin Then
-                LastConstant.Input = VisitorTotal
+                Node.Input = VisitorTotal
                 BoolFillin = True
             Else
-                LastConstant.Input = ConversionOutputTemp
+                Node.Input = ConversionOutputTemp
             End If
 
-            ConversionOutputTemp = LastConstant.Output
+            ConversionOutputTemp = Node.Output
 
-            If LastConstant.ConversionValue > 0 Then
-                ConversionValueRevenue += (LastConstant.ConversionValue * ConversionOutputTemp)
-                ConversionValueSpend += ConversionOutputTemp
+            If Node.ConversionValue > 0 Then
+                ConversionValueRevenue += (Node.ConversionValue * ConversionOutputTemp)
+                ProfitableEvents += ConversionOutputTemp
             End If
-            If LastConstant.ConversionValue < 0 Then
-                TotalVisitorCost += (Math.Abs(LastConstant.ConversionValue) * ConversionOutputTemp)
-                ConversionValueConvSpend += (Math.Abs(LastConstant.ConversionValue) * ConversionOutputTemp)
+            If Node.ConversionValue < 0 Then
+                TotalVisitorCost += (Math.Abs(Node.ConversionValue) * ConversionOutputTemp)
+                ConversionValueConvSpend += (Math.Abs(Node.ConversionValue) * ConversionOutputTemp)
             End If
         Next
         NetGain = ConversionValueRevenue - GrossValueSpend - ConversionValueConvSpend
         NetFinalConversionCost = Math.Round(TotalVisitorCost / ConversionOutputTemp, 2)
-        VisitorCost = Math.Round(NetGain / VisitorTotal, 2)
+        ProfitPerVisitor = Math.Round(NetGain / VisitorTotal, 2)
         If ResultsGrid.Rows.Count = 0 Then Exit Sub
         With ResultsGrid.Rows(0)
-            .Cells(0).Value = Math.Round(ConversionValueSpend).ToString
+            .Cells(0).Value = Math.Round(ProfitableEvents).ToString
             .Cells(1).Value = GrossValueSpend.ToString
             .Cells(1).ValueType = GetType(Decimal)
             .Cells(1).Style.Format = "C2"
@@ -257,15 +257,15 @@ Public Class Main
             .Cells(5).ValueType = GetType(Decimal)
             .Cells(5).Style.Format = "C2"
             .Cells(5).Value = CSng(.Cells(5).Value)
-            If VisitorCost > 0 Then
+            If ProfitPerVisitor > 0 Then
                 .Cells(6).Style.ForeColor = Color.Green
                 ResultsGrid.Columns("VisitorProfit").HeaderText = "Profit Per Initial Visitor"
             End If
-            If VisitorCost < 0 Then
+            If ProfitPerVisitor < 0 Then
                 .Cells(6).Style.ForeColor = Color.Red
                 ResultsGrid.Columns("VisitorProfit").HeaderText = "Loss Per Initial Visitor"
             End If
-            .Cells(6).Value = VisitorCost.ToString
+            .Cells(6).Value = ProfitPerVisitor.ToString
             .Cells(6).ValueType = GetType(Decimal)
             .Cells(6).Style.Format = "C2"
             .Cells(6).Value = CSng(.Cells(6).Value)
